@@ -36,6 +36,10 @@ Partial Public Class CURVA
 
         importa_curva.ShowDialog()
     End Sub
+    Private Sub ComboBox41_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox41.SelectedIndexChanged
+        ' The header lines box (TextBox59) is read only by the custom txt import.
+        Panel77.Visible = (ComboBox41.SelectedItem = "Custom txt file")
+    End Sub
     Public Sub IMPORTA()
 
     End Sub
@@ -241,7 +245,7 @@ Partial Public Class CURVA
             switche_canal(10) = CheckBox28
             ' The target trace is switched on and marked imported so it is drawn and later written
             ' to the project.
-            switche_canal(cual_canal).Checked = True
+            trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
             variacion_en_el_sistema()
@@ -344,7 +348,7 @@ Partial Public Class CURVA
             switche_canal(8) = CheckBox22
             switche_canal(9) = CheckBox25
             switche_canal(10) = CheckBox28
-            switche_canal(cual_canal).Checked = True
+            trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
 
@@ -442,7 +446,7 @@ Partial Public Class CURVA
             switche_canal(8) = CheckBox22
             switche_canal(9) = CheckBox25
             switche_canal(10) = CheckBox28
-            switche_canal(cual_canal).Checked = True
+            trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
 
@@ -534,7 +538,7 @@ Partial Public Class CURVA
             switche_canal(8) = CheckBox22
             switche_canal(9) = CheckBox25
             switche_canal(10) = CheckBox28
-            switche_canal(cual_canal).Checked = True
+            trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
 
@@ -666,7 +670,9 @@ Partial Public Class CURVA
         Dim proyecto_temp As String
         proyecto_temp = proyecto.ToString
 
-        ' The project text is rebuilt from the current traces before either save path uses it.
+        ' The project text is emptied and rebuilt from the current traces before either save path
+        ' uses it.
+        proyecto.Clear()
         guarda_variable_proyecto()
 
         Dim osw As StreamWriter

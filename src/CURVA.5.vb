@@ -144,6 +144,35 @@ Partial Public Class CURVA
         MsgBox("frecuencia_maxima r1:  " & CStr(respuesta(1).frecuencia(respuesta(1).numero_de_frecuencias).frecuencia))
         MsgBox("numero de frec r1:  " & CStr(respuesta(1).numero_de_frecuencias))
     End Sub
+    Private Sub Button29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+        Dim destino, dato As Integer
+        If respuesta(11).autorizacion_porque_hay_datos = False Then
+            MsgBox("No trace is going to Sum 1")
+            Exit Sub
+        End If
+        destino = Val(ComboBox102.Text)
+        ' Values are copied, not the points, so later changes of the sum leave the copy as it was.
+        respuesta(destino).numero_de_frecuencias = respuesta(11).numero_de_frecuencias
+        For dato = 0 To respuesta(11).numero_de_frecuencias
+            respuesta(destino).frecuencia(dato).frecuencia = respuesta(11).frecuencia(dato).frecuencia
+            respuesta(destino).frecuencia(dato).nivel = respuesta(11).frecuencia(dato).nivel
+            respuesta(destino).frecuencia(dato).angulo_de_fase = respuesta(11).frecuencia(dato).angulo_de_fase
+        Next
+        respuesta(destino).curva_importada = True
+        trazo_active_checkbox(destino).Checked = True
+        Call variacion_en_el_sistema()
+    End Sub
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+        Dim dato As Integer
+        Dim texto As New System.Text.StringBuilder
+        ' Angle numbers go in steps of 5 degrees: 0 is 0º, 1 is 5º, 2 is 10º.
+        Dim angulo_real As Integer = Val(TextBox57.Text) * 5
+        TextBox60.Text = angulo_real
+        For dato = 1 To respuesta(1).numero_de_frecuencias
+            texto.Append(TextBox56.Text & vbTab & angulo_real & vbTab & respuesta(1).frecuencia(dato).frecuencia & vbTab & respuesta(1).frecuencia(dato).nivel & vbTab & respuesta(1).frecuencia(dato).angulo_de_fase & vbNewLine)
+        Next
+        TextBox55.Text = texto.ToString
+    End Sub
     Private Sub ComboBox68_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged, ComboBox68.SelectedIndexChanged, ComboBox70.SelectedIndexChanged, ComboBox74.SelectedIndexChanged, ComboBox78.SelectedIndexChanged, ComboBox82.SelectedIndexChanged, ComboBox86.SelectedIndexChanged, ComboBox90.SelectedIndexChanged, ComboBox94.SelectedIndexChanged, ComboBox98.SelectedIndexChanged
         Dim cual_id As Integer
         Dim este_combobox As ComboBox
