@@ -332,12 +332,12 @@ Partial Public Class CURVA
         End If
 
 
-        If respuesta(11).estado = True And respuesta(1).autorizacion_porque_hay_datos = True Then
+        If respuesta(11).estado = True And respuesta(11).autorizacion_porque_hay_datos = True Then
             TextBox49.Text = "S: " + CStr(Math.Round(niveles(11) * 10) / 10) + " dB"
         Else : TextBox49.Text = ""
         End If
 
-        If respuesta(11).estado = True And respuesta(1).autorizacion_porque_hay_datos = True Then
+        If respuesta(11).estado = True And respuesta(11).autorizacion_porque_hay_datos = True Then
             TextBox50.Text = "S: " + CStr(Math.Round(fases(11) * 10) / 10) + " deg"
         Else : TextBox50.Text = ""
         End If

@@ -33,6 +33,14 @@ Public Class ViewTests
             Assert.Equal("1: 3 dB", form.TextBox1.Text)
             Assert.Equal("1: 0 deg", form.TextBox40.Text)
             Assert.Equal("", form.TextBox2.Text)         ' trace 2 is off
+
+            form.CheckBox34.Checked = True               ' trace 1: Add to sum
+            form.CheckBox79.Checked = True               ' Sum curve active
+            RaiseMouseMove(form.PictureBox1, 200, 50)
+            Assert.Equal("S: 3 dB", form.TextBox49.Text)
+            form.CheckBox34.Checked = False              ' no trace goes to the sum: it is not drawn
+            RaiseMouseMove(form.PictureBox1, 200, 50)
+            Assert.Equal("", form.TextBox49.Text)
         End Using
     End Sub
 
