@@ -245,8 +245,9 @@ Partial Public Class CURVA
         ' handler.
         If commandline.Length = 2 Then
 
-            Dim abre_si_hay_archivo_de = New StreamReader(commandline(1))
-            Call abre_archivo_proyecto(abre_si_hay_archivo_de, commandline(1))
+            Using abre_si_hay_archivo_de = New StreamReader(commandline(1))
+                Call abre_archivo_proyecto(abre_si_hay_archivo_de, commandline(1))
+            End Using
 
         End If
 
@@ -346,7 +347,12 @@ Partial Public Class CURVA
         Next
 
         canvas_para_respuesta.DrawImage(bitmap_respuesta, 0, 0)
+        canvas_para_respuesta.Dispose()
+        pen_gris_1_pixel.Dispose()
+        fuente_letra.Dispose()
 
+        ' The bitmap of the previous redraw is freed as this one takes its place.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = bitmap_respuesta
     End Sub
 #End Region

@@ -93,6 +93,10 @@ Partial Public Class CURVA
 
 
         uno.DrawImage(auxiliar, 0, 0)
+        uno.Dispose()
+        pluma_auxiliar.Dispose()
+        fuente.Dispose()
+        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
         PictureBox2.Image = auxiliar
     End Sub
 

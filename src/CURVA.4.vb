@@ -568,16 +568,15 @@ Partial Public Class CURVA
         For i = 1 To respuesta(cual_canal).numero_de_frecuencias - 1
             variacion_angular = Math.Abs(respuesta(cual_canal).frecuencia(i).angulo_de_fase - respuesta(cual_canal).frecuencia(i + 1).angulo_de_fase)
             If variacion_angular > 300 Then
-                ' For example -170 followed by 175 differs by 345; the earlier point is negative,
-                ' so 175 and all later points get -360 and it becomes -185. When the earlier point
-                ' is exactly 0 no shift is made.
-                If respuesta(cual_canal).frecuencia(i).angulo_de_fase < 0 Then
+                ' For example -170 followed by 175 differs by 345; the jump is upward, so 175 and
+                ' all later points get -360 and it becomes -185. A downward jump adds 360.
+                If respuesta(cual_canal).frecuencia(i + 1).angulo_de_fase > respuesta(cual_canal).frecuencia(i).angulo_de_fase Then
                     ' Shifts accumulate, so a later wrap is measured against points already moved
                     ' by earlier ones.
                     For contador = i + 1 To respuesta(cual_canal).numero_de_frecuencias
                         respuesta(cual_canal).frecuencia(contador).angulo_de_fase = respuesta(cual_canal).frecuencia(contador).angulo_de_fase - 360
                     Next
-                ElseIf respuesta(cual_canal).frecuencia(i).angulo_de_fase > 0 Then
+                ElseIf respuesta(cual_canal).frecuencia(i + 1).angulo_de_fase < respuesta(cual_canal).frecuencia(i).angulo_de_fase Then
                     For contador = i + 1 To respuesta(cual_canal).numero_de_frecuencias
                         respuesta(cual_canal).frecuencia(contador).angulo_de_fase = respuesta(cual_canal).frecuencia(contador).angulo_de_fase + 360
                     Next
@@ -585,6 +584,8 @@ Partial Public Class CURVA
 
             End If
         Next
+        ' The sum and both charts are made again from the unwrapped phase.
+        variacion_en_el_sistema()
     End Sub
 
     Public Sub NORMALIZA()

@@ -11,10 +11,11 @@ Partial Public Class CURVA
         Me.OpenFileDialog1.ShowDialog()
     End Sub
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Dim archivo_proyecto As New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile())
-        Dim proyecto As String
-        Me.Text = "Opening project, please wait..."
-        Call abre_archivo_proyecto(archivo_proyecto, Me.OpenFileDialog1.FileName)
+        Using archivo_proyecto As New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile())
+            Dim proyecto As String
+            Me.Text = "Opening project, please wait..."
+            Call abre_archivo_proyecto(archivo_proyecto, Me.OpenFileDialog1.FileName)
+        End Using
     End Sub
     ''' <summary>
     ''' Reads a project as a strict sequence of lines, so the order of reads must match the order
@@ -108,31 +109,35 @@ Partial Public Class CURVA
         ' Setting this flag stops the change handlers from writing each control back into
         ' respuesta and recalculating once per control while it is being filled.
         controles_deshabilitados = True
-        For i = 1 To numero_maximo_de_curvas - 1
-            trazo_active_checkbox(i).Checked = respuesta(i).estado
-            trazo_lpf_checkbox(i).Checked = respuesta(i).boolean_hi_cut_encendido
-            trazo_lpf_tipo_combobox(i).SelectedIndex = respuesta(i).tipo_de_filtro_hi_cut
-            ' NumericUpDown.Value throws if a loaded value lies outside the control's Minimum and
-            ' Maximum.
-            trazo_lpf_xfrec_numericupdown(i).Value = respuesta(i).hi_cut_frecuencia_de_corte
-            trazo_hpf_checkbox(i).Checked = respuesta(i).boolean_low_cut_encendido
-            trazo_hpf_tipo_combobox(i).SelectedIndex = respuesta(i).tipo_de_filtro_low_cut
-            trazo_hpf_xfrec_numericupdown(i).Value = respuesta(i).low_cut_frecuencia_de_corte
-            trazo_delay_numericupdown(i).Value = respuesta(i).delay
-            trazo_gain_numericupdown(i).Value = respuesta(i).gain
-            trazo_sumado_checkbox(i).Checked = respuesta(i).estado_de_suma
-            ' suma_yendo_a is stored 1-based and the list is 0-based: 1 selects index 0. A stored
-            ' 0 gives -1, which clears the selection.
-            trazo_va_a_suma_n_combobox(i).SelectedIndex = respuesta(i).suma_yendo_a - 1
-            ' Any nonzero polarity, such as 180, shows as the second entry.
-            If respuesta(i).polaridad = 0 Then
-                trazo_polaridad(i).SelectedIndex = 0
-            Else
-                trazo_polaridad(i).SelectedIndex = 1
-            End If
-        Next i
-        CheckBox79.Checked = respuesta(11).estado
-        controles_deshabilitados = False
+        Try
+            For i = 1 To numero_maximo_de_curvas - 1
+                trazo_active_checkbox(i).Checked = respuesta(i).estado
+                trazo_lpf_checkbox(i).Checked = respuesta(i).boolean_hi_cut_encendido
+                trazo_lpf_tipo_combobox(i).SelectedIndex = respuesta(i).tipo_de_filtro_hi_cut
+                ' NumericUpDown.Value throws if a loaded value lies outside the control's Minimum and
+                ' Maximum.
+                trazo_lpf_xfrec_numericupdown(i).Value = respuesta(i).hi_cut_frecuencia_de_corte
+                trazo_hpf_checkbox(i).Checked = respuesta(i).boolean_low_cut_encendido
+                trazo_hpf_tipo_combobox(i).SelectedIndex = respuesta(i).tipo_de_filtro_low_cut
+                trazo_hpf_xfrec_numericupdown(i).Value = respuesta(i).low_cut_frecuencia_de_corte
+                trazo_delay_numericupdown(i).Value = respuesta(i).delay
+                trazo_gain_numericupdown(i).Value = respuesta(i).gain
+                trazo_sumado_checkbox(i).Checked = respuesta(i).estado_de_suma
+                ' suma_yendo_a is stored 1-based and the list is 0-based: 1 selects index 0. A stored
+                ' 0 gives -1, which clears the selection.
+                trazo_va_a_suma_n_combobox(i).SelectedIndex = respuesta(i).suma_yendo_a - 1
+                ' Any nonzero polarity, such as 180, shows as the second entry.
+                If respuesta(i).polaridad = 0 Then
+                    trazo_polaridad(i).SelectedIndex = 0
+                Else
+                    trazo_polaridad(i).SelectedIndex = 1
+                End If
+            Next i
+            CheckBox79.Checked = respuesta(11).estado
+        Finally
+            ' The flag is cleared even when a loaded value throws, so later edits are not ignored.
+            controles_deshabilitados = False
+        End Try
     End Sub
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         MsgBox("frecuencia minima r2 : " & CStr(respuesta(2).frecuencia(1).frecuencia))

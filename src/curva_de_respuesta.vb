@@ -94,8 +94,6 @@ Public Class curva_de_respuesta
                 a = frecuencia(0).nivel
             Case frecuencia(numero_de_frecuencias).frecuencia
                 a = frecuencia(numero_de_frecuencias).nivel
-            Case 20
-                a = 10.0
             Case Else
                 ' Needs frequencies in ascending order; the first point at or above the query
                 ' becomes the upper neighbour.

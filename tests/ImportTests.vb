@@ -10,13 +10,20 @@ Public Class ImportTests
     <Fact>
     Public Sub SatLive_import_skips_star_lines_unwraps_phase_and_ticks_the_trace_Active_box()
         Using form = ShownForm()
-            Import(form, "Sat-Live txt", 2, "20.0 -3.0 10.0" & vbCrLf & "* comment" & vbCrLf & "100.0  0.0 -170.0" & vbCrLf & "1000.0 -6.0 175.0" & vbCrLf)
+            form.CheckBox44.Checked = True               ' trace 2: Add to sum
+            Import(form, "Sat-Live txt", 2, "20.0 -3.0 10.0" & vbCrLf & "* comment" & vbCrLf & "100.0  0.0 -170.0" & vbCrLf & "1000.0 -6.0 175.0" & vbCrLf &
+                   "2000.0 -6.0 170.0" & vbCrLf & "4000.0 -6.0 -175.0" & vbCrLf)
 
-            Assert.Equal(3, form.respuesta(2).numero_de_frecuencias)
+            Assert.Equal(5, form.respuesta(2).numero_de_frecuencias)
             AssertPoint(form, 2, 1, 20, -3, 10)
             AssertPoint(form, 2, 2, 100, 0, -170)
             ' 175 after -170 is a wrap: it becomes -185.
             AssertPoint(form, 2, 3, 1000, -6, -185)
+            ' -175 after 170 wraps the other way, so it ends 15 degrees above -190.
+            AssertPoint(form, 2, 5, 4000, -6, -175)
+            ' The sum made by the import already follows the unwrapped phase.
+            Dim sumPoint = form.respuesta(11).frecuencia(229)
+            Assert.Equal(CDbl(form.respuesta(2).grados_en(sumPoint.frecuencia)), CDbl(sumPoint.angulo_de_fase), 1)
             Assert.True(form.respuesta(2).estado)
             Assert.True(form.respuesta(2).curva_importada)
             Assert.True(form.trazo_active_checkbox(2).Checked)

@@ -19,6 +19,8 @@ Public Class ProjectTests
 
         Using form = ShownForm()
             RaiseFileOk(form.OpenFileDialog1, path)
+            ' The project file is closed once it is read.
+            File.Open(path, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
 
             Assert.True(form.CheckBox50.Checked)
             Assert.True(form.CheckBox47.Checked)

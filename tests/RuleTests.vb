@@ -12,6 +12,7 @@ Public Class RuleTests
         Assert.Equal(0.0, CDbl(curve.nivel_en(105)), 4)  ' -1 dB halfway, plus the gain
         Assert.Equal(20.0, CDbl(curve.grados_en(105)), 4)
         Assert.Equal(-100.0, CDbl(curve.nivel_en(50)))   ' below the first point: no gain added
+        Assert.Equal(-100.0, CDbl(curve.nivel_en(20)))
         Assert.Equal(-100.0, CDbl(curve.nivel_en(200)))
         Assert.Equal(0.0, CDbl(curve.grados_en(200)))
     End Sub
