@@ -3,9 +3,9 @@ Public Class ViewTests
     <Fact>
     Public Sub Graphic_options_move_the_level_window_and_the_frequency_range()
         Using form = ShownForm()
-            ' Start: bottom -12 dB, range 24 dB, so the centre is 0 dB.
             Dim levelChart As Image = form.PictureBox1.Image
             Dim phaseChart As Image = form.PictureBox2.Image
+            ' Start: bottom -12 dB, range 24 dB, so the centre is 0 dB.
             form.NumericUpDown45.Value = 10              ' Offset (dB): the centre
             ' A redraw frees the charts it replaces.
             Assert.Throws(Of ArgumentException)(Function() levelChart.Width)
