@@ -280,7 +280,7 @@ Partial Public Class CURVA
             ' Frequency labels go every 100 px starting at x = 50. Rounding keeps one decimal, so
             ' 31.47 shows as 31.5.
             Dim frecuencia As Single, texto_de_frecuencia As String
-            frecuencia = vision_respuesta.ordenada_invertida(i)
+            frecuencia = vision_respuesta.absisa_invertida(i)
             texto_de_frecuencia = Math.Round(frecuencia * 10) / 10
             ' The label is shifted left by about 5 px per character to centre it on the tick. For
             ' example, "1000" (4 chars) moves 20 px left.
@@ -291,10 +291,10 @@ Partial Public Class CURVA
         ' dB labels go every 50 px from the top and stop 50 px above the bottom, which leaves room
         ' for the Hz labels drawn at alto - 20.
         For i = 50 To vision_respuesta.alto_de_canvas - 50 Step 50
-            Dim abcisa As Single, texto_de_abcisa As String
-            abcisa = vision_respuesta.absisa_invertida(i)
-            texto_de_abcisa = Math.Round(abcisa * 10) / 10
-            canvas_para_respuesta.DrawString(texto_de_abcisa & "dB", fuente_letra, Brushes.LightGray, 2, i - 7)
+            Dim nivel As Single, texto_de_nivel As String
+            nivel = vision_respuesta.ordenada_invertida(i)
+            texto_de_nivel = Math.Round(nivel * 10) / 10
+            canvas_para_respuesta.DrawString(texto_de_nivel & "dB", fuente_letra, Brushes.LightGray, 2, i - 7)
             canvas_para_respuesta.DrawLine(pen_gris_1_pixel, 50, i, 60, i)
         Next
 
@@ -325,11 +325,11 @@ Partial Public Class CURVA
                 For i = 1 To vision_respuesta.ancho_de_canvas
                     Dim frecuencia As Single, nivel As Single
 
-                    frecuencia = vision_respuesta.ordenada_invertida(i)
+                    frecuencia = vision_respuesta.absisa_invertida(i)
                     nivel = respuesta(k).nivel_en(frecuencia)
 
                     Dim ordenada As Integer
-                    ordenada = vision_respuesta.absisa(nivel)
+                    ordenada = vision_respuesta.ordenada(nivel)
 
                     punto_re.X = i
                     punto_re.Y = ordenada

@@ -45,7 +45,7 @@ Partial Public Class CURVA
         Dim i As Integer
         For i = 50 To vision_fase.ancho_de_canvas Step 100
             Dim valor As Single 'tiene que definir el tamaño de la variable
-            valor = vision_fase.ordenada_invertida(i)
+            valor = vision_fase.absisa_invertida(i)
             Dim aux As String
             aux = Math.Round(valor * 10) / 10
             uno.DrawString(aux + "Hz", fuente, Brushes.LightGray, i - (aux.Length / 2 * 10), vision_fase.alto_de_canvas - 20)
@@ -54,7 +54,7 @@ Partial Public Class CURVA
 
         For i = 25 To (vision_fase.alto_de_canvas - 25) Step 25
             Dim valor As Single 'tiene que definir el tamaño de la variable
-            valor = vision_fase.absisa_invertida(i)
+            valor = vision_fase.ordenada_invertida(i)
             Dim aux As String
             aux = Math.Round(valor * 10) / 10
             uno.DrawString(aux + "", fuente, Brushes.LightGray, 2, i - 7)
@@ -77,11 +77,11 @@ Partial Public Class CURVA
         For numero_de_curva = 1 To numero_maximo_de_curvas       'PRIMER 'FOR' = DIBUJA CURVA
             If respuesta(numero_de_curva).estado = True And respuesta(numero_de_curva).autorizacion_porque_hay_datos = True Then
                 For i = 1 To vision_fase.ancho_de_canvas
-                    Dim un_valor_de_angulo As Single = vision_fase.ordenada_invertida(i)
-                    Dim un_valor_de_fase As Single = respuesta(numero_de_curva).grados_en(un_valor_de_angulo)
-                    Dim la_respuesta As Integer = vision_fase.absisa(un_valor_de_fase)
+                    Dim frecuencia As Single = vision_fase.absisa_invertida(i)
+                    Dim un_valor_de_fase As Single = respuesta(numero_de_curva).grados_en(frecuencia)
+                    Dim ordenada As Integer = vision_fase.ordenada(un_valor_de_fase)
                     TMP2.X = i
-                    TMP2.Y = la_respuesta
+                    TMP2.Y = ordenada
                     If i <> 1 Then
                         uno.DrawLine(respuesta(numero_de_curva).lapiz, tmp, TMP2)
                     End If
@@ -189,10 +189,10 @@ Partial Public Class CURVA
         pos.X = e.X
         pos.Y = e.Y
 
-        Dim actual_absisa_invertida As Single = vision_respuesta.ordenada_invertida(pos.X)
-        Dim actual_ordenada_invertida As Single = vision_respuesta.absisa_invertida(pos.Y)
+        Dim actual_absisa_invertida As Single = vision_respuesta.absisa_invertida(pos.X)
+        Dim actual_ordenada_invertida As Single = vision_respuesta.ordenada_invertida(pos.Y)
 
-        Dim la_pcional_ordenada_invertida As Single = vision_fase.absisa_invertida(pos.Y)
+        Dim la_pcional_ordenada_invertida As Single = vision_fase.ordenada_invertida(pos.Y)
 
         Label1.Text = "Freq: " + CStr(Math.Round(actual_absisa_invertida * 10) / 10) + " Hz."
         Label2.Text = ""
@@ -452,14 +452,14 @@ Partial Public Class CURVA
         Dim pos As Point = New Point()
         pos.X = e.X
         pos.Y = e.Y
-        Dim actual_ordenada_invertida As Single = vision_fase.ordenada_invertida(pos.X)
-        Dim actual_absisa_invertida As Single = vision_fase.absisa_invertida(pos.Y)
-        Label1.Text = "Freq: " + CStr(Math.Round(actual_ordenada_invertida * 10) / 10) + " Hz."
+        Dim actual_absisa_invertida As Single = vision_fase.absisa_invertida(pos.X)
+        Dim actual_ordenada_invertida As Single = vision_fase.ordenada_invertida(pos.Y)
+        Label1.Text = "Freq: " + CStr(Math.Round(actual_absisa_invertida * 10) / 10) + " Hz."
         Label2.Text = ""
-        Label14.Text = "Freq: " + CStr(Math.Round(actual_ordenada_invertida * 10) / 10) + " Hz."
-        Label8.Text = "Angle: " + CStr(actual_absisa_invertida) + " deg."
+        Label14.Text = "Freq: " + CStr(Math.Round(actual_absisa_invertida * 10) / 10) + " Hz."
+        Label8.Text = "Angle: " + CStr(actual_ordenada_invertida) + " deg."
 
-        genera_nivel_y_fase_inmediato(actual_ordenada_invertida)
+        genera_nivel_y_fase_inmediato(actual_absisa_invertida)
     End Sub
 
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged, ComboBox12.SelectedIndexChanged, ComboBox16.SelectedIndexChanged, ComboBox20.SelectedIndexChanged, ComboBox24.SelectedIndexChanged, ComboBox28.SelectedIndexChanged, ComboBox32.SelectedIndexChanged, ComboBox36.SelectedIndexChanged, ComboBox40.SelectedIndexChanged

@@ -25,7 +25,7 @@ Public Class parametros_de_visualizacion_de_r_fase
         grados_arriba = grados_arriba_
     End Sub
 
-    Function ordenada_invertida(ByVal x As Single)
+    Function absisa_invertida(ByVal x As Single)
         Dim frecuencia As Single
         Dim numero_de_octavas As Single
 
@@ -40,7 +40,7 @@ Public Class parametros_de_visualizacion_de_r_fase
         Return frecuencia
     End Function
 
-    Function absisa_invertida(ByVal yy As Single)
+    Function ordenada_invertida(ByVal yy As Single)
         Dim graditos_ As Single
 
         graditos_ = yy
@@ -50,7 +50,7 @@ Public Class parametros_de_visualizacion_de_r_fase
         Return graditos_
     End Function
 
-    Function absisa(ByVal graditos_ As Single)
+    Function ordenada(ByVal graditos_ As Single)
         'Convierte los grados de fase a una coordenada vertical en pixels
 
         'Incoming phase in degrees to convert into vertical pixel coodinate. 

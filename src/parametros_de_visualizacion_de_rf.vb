@@ -30,13 +30,13 @@ Public Class parametros_de_visualizacion_de_rf
 
         safe = nivel_de_abajo
 
-        ' absisa_invertida(0) is the top level, nivel_de_abajo + rango_dinamico, so this is the
+        ' ordenada_invertida(0) is the top level, nivel_de_abajo + rango_dinamico, so this is the
         ' midpoint. For example, a bottom of -60 dB with an 80 dB range gives -20 dB.
-        centro_en_db_actual = (absisa_invertida(0) + safe) / 2
+        centro_en_db_actual = (ordenada_invertida(0) + safe) / 2
 
     End Function
 
-    Function ordenada_invertida(ByVal x As Single)
+    Function absisa_invertida(ByVal x As Single)
         Dim frecuencia As Single
         Dim numero_de_octavas As Single
 
@@ -51,14 +51,14 @@ Public Class parametros_de_visualizacion_de_rf
         Return frecuencia
     End Function
 
-    Function absisa_invertida(ByVal yy As Single)
+    Function ordenada_invertida(ByVal yy As Single)
         Dim nivelcito_ As Single
         nivelcito_ = yy
         nivelcito_ = nivel_de_abajo + ((alto_de_canvas - (nivelcito_))) * (rango_dinamico / (alto_de_canvas))
         Return nivelcito_
     End Function
 
-    Function absisa(ByVal nivelcito_ As Single)
+    Function ordenada(ByVal nivelcito_ As Single)
         '-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-
         'Convierte el nivel en dB a una coordenada vertical en pixels
         '-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-

@@ -33,7 +33,7 @@ Public Class ViewTests
 
             RaiseMouseMove(form.PictureBox1, 200, 50)
 
-            Dim frequency As Single = form.vision_respuesta.ordenada_invertida(200)
+            Dim frequency As Single = form.vision_respuesta.absisa_invertida(200)
             Assert.Equal("Freq: " & CStr(Math.Round(frequency * 10) / 10) & " Hz.", form.Label1.Text)
             Assert.Equal("1: 3 dB", form.TextBox1.Text)
             Assert.Equal("1: 0 deg", form.TextBox40.Text)
