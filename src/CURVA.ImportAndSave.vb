@@ -205,8 +205,7 @@ Partial Public Class CURVA
 
 
                     ' The first column goes to frecuencia, the second to nivel and everything
-                    ' after the second gap to angulo_de_fase, despite the temporary variables'
-                    ' names.
+                    ' after the second gap to angulo_de_fase.
                     cadena_temp_3 = line.Substring(0, index_temp)
                     cadena_temp_4 = line.Substring(primer_caracter_1, index21_temp - primer_caracter_1)
                     i = index21_temp + 1
@@ -221,12 +220,12 @@ Partial Public Class CURVA
                     ' Val reads digits up to the first character it cannot parse and always uses
                     ' "." as the decimal point, whatever the culture; "125.5 Hz" gives 125.5, and
                     ' text with no leading number gives 0.
-                    angulo_de_fase_temp = Val(cadena_temp_3)
+                    frecuencia_temp = Val(cadena_temp_3)
                     nivel_temp = Val(cadena_temp_4)
-                    frecuencia_temp = Val(cadena_temp_5)
-                    respuesta(cual_canal).frecuencia(linea_actual).frecuencia = angulo_de_fase_temp
+                    angulo_de_fase_temp = Val(cadena_temp_5)
+                    respuesta(cual_canal).frecuencia(linea_actual).frecuencia = frecuencia_temp
                     respuesta(cual_canal).frecuencia(linea_actual).nivel = nivel_temp
-                    respuesta(cual_canal).frecuencia(linea_actual).angulo_de_fase = frecuencia_temp
+                    respuesta(cual_canal).frecuencia(linea_actual).angulo_de_fase = angulo_de_fase_temp
                 End If
             Next
             respuesta(cual_canal).numero_de_frecuencias = lineas_del_archivo

@@ -30,12 +30,12 @@ Partial Public Class CURVA
     End Sub
 
     Private Sub dibuja_respuesta_de_fase()
-        Dim uno As Graphics
-        Dim tmp, TMP2 As Point
+        Dim canvas_para_fase As Graphics
+        Dim punto_fase_primero, punto_fase As Point
 
-        Dim auxiliar As Bitmap = New Bitmap(vision_fase.ancho_de_canvas, vision_fase.alto_de_canvas)
-        uno = Graphics.FromImage(auxiliar)
-        uno.FillRectangle(Brushes.Black, 0, 0, vision_fase.ancho_de_canvas, vision_fase.alto_de_canvas)
+        Dim bitmap_fase As Bitmap = New Bitmap(vision_fase.ancho_de_canvas, vision_fase.alto_de_canvas)
+        canvas_para_fase = Graphics.FromImage(bitmap_fase)
+        canvas_para_fase.FillRectangle(Brushes.Black, 0, 0, vision_fase.ancho_de_canvas, vision_fase.alto_de_canvas)
 
         Dim numero_de_curva As Integer
 
@@ -48,8 +48,8 @@ Partial Public Class CURVA
             valor = vision_fase.absisa_invertida(i)
             Dim aux As String
             aux = Math.Round(valor * 10) / 10
-            uno.DrawString(aux + "Hz", fuente, Brushes.LightGray, i - (aux.Length / 2 * 10), vision_fase.alto_de_canvas - 20)
-            uno.DrawLine(pluma_auxiliar, i, vision_fase.alto_de_canvas - 25, i, vision_fase.alto_de_canvas - 35)
+            canvas_para_fase.DrawString(aux + "Hz", fuente, Brushes.LightGray, i - (aux.Length / 2 * 10), vision_fase.alto_de_canvas - 20)
+            canvas_para_fase.DrawLine(pluma_auxiliar, i, vision_fase.alto_de_canvas - 25, i, vision_fase.alto_de_canvas - 35)
         Next
 
         For i = 25 To (vision_fase.alto_de_canvas - 25) Step 25
@@ -57,47 +57,47 @@ Partial Public Class CURVA
             valor = vision_fase.ordenada_invertida(i)
             Dim aux As String
             aux = Math.Round(valor * 10) / 10
-            uno.DrawString(aux + "", fuente, Brushes.LightGray, 2, i - 7)
-            uno.DrawLine(pluma_auxiliar, 50, i, 60, i)
+            canvas_para_fase.DrawString(aux + "", fuente, Brushes.LightGray, 2, i - 7)
+            canvas_para_fase.DrawLine(pluma_auxiliar, 50, i, 60, i)
         Next
 
 
         If vision_fase.boolean_dibujar_rejillas = True Then       'dibuja rejilla
             For i = 50 To vision_fase.ancho_de_canvas Step 100
-                uno.DrawLine(pluma_auxiliar, i, vision_fase.alto_de_canvas - 25, i, 0)
+                canvas_para_fase.DrawLine(pluma_auxiliar, i, vision_fase.alto_de_canvas - 25, i, 0)
             Next
 
             For i = 25 To (vision_fase.alto_de_canvas - 25) Step 25
-                uno.DrawLine(pluma_auxiliar, vision_fase.ancho_de_canvas, i, 40, i)
+                canvas_para_fase.DrawLine(pluma_auxiliar, vision_fase.ancho_de_canvas, i, 40, i)
             Next
         End If
 
-        tmp.X = 0
-        tmp.Y = 0
+        punto_fase_primero.X = 0
+        punto_fase_primero.Y = 0
         For numero_de_curva = 1 To numero_maximo_de_curvas       'PRIMER 'FOR' = DIBUJA CURVA
             If respuesta(numero_de_curva).estado = True And respuesta(numero_de_curva).autorizacion_porque_hay_datos = True Then
                 For i = 1 To vision_fase.ancho_de_canvas
                     Dim frecuencia As Single = vision_fase.absisa_invertida(i)
                     Dim un_valor_de_fase As Single = respuesta(numero_de_curva).grados_en(frecuencia)
                     Dim ordenada As Integer = vision_fase.ordenada(un_valor_de_fase)
-                    TMP2.X = i
-                    TMP2.Y = ordenada
+                    punto_fase.X = i
+                    punto_fase.Y = ordenada
                     If i <> 1 Then
-                        uno.DrawLine(respuesta(numero_de_curva).lapiz, tmp, TMP2)
+                        canvas_para_fase.DrawLine(respuesta(numero_de_curva).lapiz, punto_fase_primero, punto_fase)
                     End If
-                    tmp.X = TMP2.X
-                    tmp.Y = TMP2.Y
+                    punto_fase_primero.X = punto_fase.X
+                    punto_fase_primero.Y = punto_fase.Y
                 Next
             End If
         Next
 
 
-        uno.DrawImage(auxiliar, 0, 0)
-        uno.Dispose()
+        canvas_para_fase.DrawImage(bitmap_fase, 0, 0)
+        canvas_para_fase.Dispose()
         pluma_auxiliar.Dispose()
         fuente.Dispose()
         If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
-        PictureBox2.Image = auxiliar
+        PictureBox2.Image = bitmap_fase
     End Sub
 
 
@@ -357,7 +357,7 @@ Partial Public Class CURVA
         variacion_en_el_sistema()
     End Sub
 
-    Private Function brasafen(ByVal palabra As String, ByVal texto As String)
+    Private Function valor_tras_palabra(ByVal palabra As String, ByVal texto As String)
         Dim i As Integer
 
         Dim tamanio As Integer = palabra.Length
@@ -383,7 +383,7 @@ Partial Public Class CURVA
         proyecto = proyecto.Append(texto + vbNewLine)
     End Sub
 
-    Private Function brasafen_string(ByVal palabra As String, ByVal texto As String)
+    Private Function valor_tras_palabra_string(ByVal palabra As String, ByVal texto As String)
         Dim i As Integer
         Dim tamanio As Integer = palabra.Length
         i = texto.IndexOf(palabra, 0)
