@@ -44,118 +44,44 @@ Partial Public Class CURVA
 
     End Sub
     Private Sub importa_curva_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles importa_curva.FileOk
-        Dim numero_de_frequencias As Integer
         Dim lineas_del_archivo As Integer
         Dim primer_caracter As Integer
         Dim primer_caracter2 As Integer
         Dim primer_caracter3 As Integer
         Dim line As String
-        Dim ultimo_caracter2 As Integer
-        Dim cadena_de_numeros() As String
-        Dim numero As String
-        Dim index As Integer
-        Dim index2 As Integer
-        Dim index3 As Integer
-        Dim linea_actual_del_archivo As Integer
         Dim primer_caracter_1 As Integer
-        Dim ultimo_caracter_1 As Integer
-        Dim ultimo_caracter_2 As Integer
-        Dim ultimo_caracter_3 As Integer
         Dim objstreamreader As New StreamReader(importa_curva.OpenFile, True)
         Dim cual_canal As Integer = ComboBox42.SelectedIndex + 1
-        Dim tipo_de_importacion_de_archivos As Integer
         Dim variacion_angular As Single
         Dim i As Integer
         Dim contador As Integer
-        Dim limite_superior_frecuencia_vision As Single
-        Dim limite_inferior_frecuencia_vision As Single
-        Dim limite_superior_analisis As Single
-        Dim limite_inferior_analisis As Single
-        Dim limite_superior_calculo As Single
-        Dim limite_inferior_calculo As Single
-        Dim nivel_ajustado As Single
-        Dim angulo_de_fase_grafica As Single
-        Dim numero_de_frecuencias_a_analizar As Integer
-        Dim recorrido As Integer
-        Dim conteo As Integer
-        Dim cadena_de_frecuencias As String
         Dim cadena_de_frecuencias_dividida() As String
         Dim line1 As String
-        Dim mystring As String
-        Dim cadena_de_numeros2 As String
-        Dim espacio_actual As Integer
-        Dim espacio_siguiente_frecuencia As Integer
-        Dim espacio_siguiente_magnitud As Integer
-        Dim espacio_siguiente_angulo_de_fase As Integer
-        Dim valor_temp As Integer
         Dim index_temp As Integer
         Dim index21_temp As Integer
         Dim index2_temp As Integer
-        Dim index3_temp As Integer
-        Dim index4_temp As Integer
-        Dim index5_temp As Integer
-        Dim index6_temp As Integer
         Dim cadena_temp_1 As String
         Dim cadena_temp_2 As String
         Dim cadena_temp_3 As String
         Dim cadena_temp_4 As String
         Dim cadena_temp_5 As String
-        Dim mystring_freq As String
-        Dim mystring_nivel As String
-        Dim mystring_angulo_de_fase As String
         Dim frecuencia_temp As Single
         Dim nivel_temp As Single
         Dim angulo_de_fase_temp As Single
         Dim linea_actual As Integer
         Dim cadena_de_frecuencias_dividida_temp() As String
         Dim cadena_de_frecuencias_dividida_temp2() As String
-        Dim index_frecuencia_final As Integer
-        Dim index_nivel_final As Integer
-        Dim index_angulo_de_fase_final As Integer
         Dim frecuencia_temp_1 As Single
         Dim nivel_temp_1 As Single
         Dim angulo_de_fase_temp_1 As Single
-        Dim frecuencia_final As Single
-        Dim nivel_final As Single
-        Dim angulo_de_fase_final As Single
         Dim cadena_de_frecuencias_divididaa() As String
-        Dim cadena_de_frecuencias_dividida_temp3() As String
-        Dim cadena_de_frecuencias_dividida_temp4() As String
-        Dim mystring_freq_1 As String
-        Dim mystring_nivel_1 As String
-        Dim mystring_angulo_de_fase_1 As String
-        Dim index_frecuencia_final_1 As Integer
-        Dim index_nivel_final_1 As Integer
-        Dim index_angulo_de_fase_final_1 As Integer
-        Dim cadena_de_frecuencias_dividida_temp5() As String
-        Dim index_frecuencia_final_2 As Integer
-        Dim cadena_de_frecuencias_dividida_temp6() As String
-        Dim mystring_freq_2 As String
-        Dim mystring_nivel_2 As String
-        Dim mystring_angulo_de_fase_2 As String
-        Dim index_frecuencia_final_3 As Integer
-        Dim index_nivel_final_3 As Integer
-        Dim index_angulo_de_fase_final_3 As Integer
 
-        Dim cadena_de_frecuencias_divididaa3() As String
-        Dim espacio_actual_3 As Integer
-        Dim espacio_siguiente_frecuencia_3 As Integer
-        Dim espacio_siguiente_magnitud_3 As Integer
-        Dim cadena_de_frecuencias_dividida_temp_1_3() As String
-        Dim index_frecuencia_final_3_1 As Integer
-        Dim index_nivel_final_3_1 As Integer
-        Dim index21_temp_3 As Integer
-        Dim contador_1 As Integer
-        Dim cadena_de_frecuencias_dividida_temp2_3() As String
-        Dim index2_temp_3 As Integer
         Dim comas_iguales As Integer
         Dim terminacion As Boolean
-        Dim estatus As Integer
         Dim cual_frecuencia As Integer
         Dim lineas_del_archivo_2saltados As Integer
         Dim cual_linea_del_archivo As Integer
         Dim primer_caracter_2 As Integer
-        Dim switche_canal() As CheckBox
         'LEE LINEA DEL ARCHIVO
         If ComboBox41.Text = "Sat-Live txt" Then
 
@@ -163,7 +89,7 @@ Partial Public Class CURVA
             For i = 1 To 50000
                 ' Slots 1 to 50000 start as empty strings so unread slots are never Nothing; at
                 ' most 50000 data lines are kept.
-                cadena_de_frecuencias_dividida_temp(i) = New String("")
+                cadena_de_frecuencias_dividida_temp(i) = ""
             Next
             linea_actual = 1
             For i = 1 To 50000
@@ -213,7 +139,6 @@ Partial Public Class CURVA
                         i = i + 1
                     Loop
                     primer_caracter_2 = i
-                    index2_temp = line.IndexOf(vbCrLf, primer_caracter_1)
 
 
                     cadena_temp_5 = line.Substring(primer_caracter_2, line.Length - primer_caracter_2)
@@ -229,19 +154,6 @@ Partial Public Class CURVA
                 End If
             Next
             respuesta(cual_canal).numero_de_frecuencias = lineas_del_archivo
-            ' Index 1 to 10 maps a trace number to its on/off checkbox; this block is repeated in
-            ' each import branch and must stay in the same order as the trace numbering.
-            ReDim switche_canal(10)
-            switche_canal(1) = CheckBox1
-            switche_canal(2) = CheckBox4
-            switche_canal(3) = CheckBox7
-            switche_canal(4) = CheckBox10
-            switche_canal(5) = CheckBox13
-            switche_canal(6) = CheckBox16
-            switche_canal(7) = CheckBox19
-            switche_canal(8) = CheckBox22
-            switche_canal(9) = CheckBox25
-            switche_canal(10) = CheckBox28
             ' The target trace is switched on and marked imported so it is drawn and later written
             ' to the project.
             trazo_active_checkbox(cual_canal).Checked = True
@@ -252,7 +164,7 @@ Partial Public Class CURVA
         ElseIf ComboBox41.Text = "Smaart 7 txt" Then
             ReDim cadena_de_frecuencias_dividida_temp2(50000)
             For i = 1 To 50000
-                cadena_de_frecuencias_dividida_temp2(i) = New String("")
+                cadena_de_frecuencias_dividida_temp2(i) = ""
             Next
             linea_actual = 1
 
@@ -289,12 +201,12 @@ Partial Public Class CURVA
                 If line1.Length > 6 Then
 
 
-                    index_temp = line1.IndexOf(Chr(9), 0)
+                    index_temp = line1.IndexOf(vbTab, 0)
                     index21_temp = index_temp + 1
                     If terminacion = True Then
                         ' With phase present the three columns are tab separated and the level
                         ' ends at the second tab.
-                        index2_temp = line1.IndexOf(Chr(9), index21_temp)
+                        index2_temp = line1.IndexOf(vbTab, index21_temp)
                     Else
                         index2_temp = line1.Length
 
@@ -336,17 +248,6 @@ Partial Public Class CURVA
             respuesta(cual_canal).numero_de_frecuencias = cual_frecuencia - 1
 
 
-            ReDim switche_canal(10)
-            switche_canal(1) = CheckBox1
-            switche_canal(2) = CheckBox4
-            switche_canal(3) = CheckBox7
-            switche_canal(4) = CheckBox10
-            switche_canal(5) = CheckBox13
-            switche_canal(6) = CheckBox16
-            switche_canal(7) = CheckBox19
-            switche_canal(8) = CheckBox22
-            switche_canal(9) = CheckBox25
-            switche_canal(10) = CheckBox28
             trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
@@ -355,7 +256,7 @@ Partial Public Class CURVA
         ElseIf ComboBox41.Text = "Custom txt file" Then
             ReDim cadena_de_frecuencias_dividida(50000)
             For i = 1 To 50000
-                cadena_de_frecuencias_dividida(i) = New String("")
+                cadena_de_frecuencias_dividida(i) = ""
             Next
             linea_actual = 1
             ' TextBox59 gives the number of header lines to skip; Val of non-numeric text is 0, so
@@ -381,7 +282,7 @@ Partial Public Class CURVA
             cual_frecuencia = 1
             ' Only the first data line decides the delimiter: any tab there means every row is
             ' split on tabs, otherwise on spaces.
-            If cadena_de_frecuencias_dividida(1).IndexOf(Chr(9)) <> -1 Then
+            If cadena_de_frecuencias_dividida(1).IndexOf(vbTab) <> -1 Then
                 terminacion = True
             Else
                 terminacion = False
@@ -393,7 +294,7 @@ Partial Public Class CURVA
                 If line.Length > 6 Then
 
                     If terminacion = True Then
-                        index_temp = line.IndexOf(Chr(9), 0)
+                        index_temp = line.IndexOf(vbTab, 0)
                     Else
                         index_temp = line.IndexOf(" ", 0)
 
@@ -401,12 +302,12 @@ Partial Public Class CURVA
                     i = index_temp + 1
                     ' Runs of spaces and tabs between columns are skipped, so mixed padding is
                     ' accepted.
-                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = Chr(9)
+                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = vbTab
                         i = i + 1
                     Loop
                     primer_caracter = i
                     If terminacion = True Then
-                        index21_temp = line.IndexOf(Chr(9), primer_caracter)
+                        index21_temp = line.IndexOf(vbTab, primer_caracter)
                     Else
                         index21_temp = line.IndexOf(" ", primer_caracter)
 
@@ -414,12 +315,11 @@ Partial Public Class CURVA
                     cadena_temp_1 = line.Substring(0, index_temp)
                     cadena_temp_2 = line.Substring(primer_caracter, index21_temp - primer_caracter)
                     i = index21_temp + 1
-                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = Chr(9)
+                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = vbTab
                         i = i + 1
                     Loop
                     primer_caracter2 = i
 
-                    index3_temp = line.IndexOf(vbCrLf, primer_caracter)
 
                     ' The third field runs to the end of the line and is read as phase.
                     cadena_temp_3 = line.Substring(primer_caracter2, line.Length - primer_caracter2)
@@ -434,17 +334,6 @@ Partial Public Class CURVA
                 End If
             Next
             respuesta(cual_canal).numero_de_frecuencias = lineas_del_archivo
-            ReDim switche_canal(10)
-            switche_canal(1) = CheckBox1
-            switche_canal(2) = CheckBox4
-            switche_canal(3) = CheckBox7
-            switche_canal(4) = CheckBox10
-            switche_canal(5) = CheckBox13
-            switche_canal(6) = CheckBox16
-            switche_canal(7) = CheckBox19
-            switche_canal(8) = CheckBox22
-            switche_canal(9) = CheckBox25
-            switche_canal(10) = CheckBox28
             trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
@@ -453,7 +342,7 @@ Partial Public Class CURVA
         ElseIf ComboBox41.Text = "CSV File" Then
             ReDim cadena_de_frecuencias_divididaa(50000)
             For i = 1 To 50000
-                cadena_de_frecuencias_divididaa(i) = New String("")
+                cadena_de_frecuencias_divididaa(i) = ""
             Next
             cual_linea_del_archivo = 1
             For i = 1 To 50000
@@ -477,11 +366,10 @@ Partial Public Class CURVA
 
                 ' Commas become tabs so the CSV rows go through the same tab parser as the text
                 ' formats; for example "100,85.2,-45" becomes three tab-separated fields.
-                cadena_de_frecuencias_divididaa(i) = cadena_de_frecuencias_divididaa(i).Replace(",", Chr(9))
+                cadena_de_frecuencias_divididaa(i) = cadena_de_frecuencias_divididaa(i).Replace(",", vbTab)
             Next
-            valor_temp = 0
             cual_frecuencia = 1
-            If cadena_de_frecuencias_divididaa(1).IndexOf(Chr(9)) <> -1 Then
+            If cadena_de_frecuencias_divididaa(1).IndexOf(vbTab) <> -1 Then
                 terminacion = True
             Else
                 terminacion = False
@@ -490,28 +378,27 @@ Partial Public Class CURVA
                 line = cadena_de_frecuencias_divididaa(linea_actual)
                 If line.Length > 6 Then
                     If terminacion = True Then
-                        index_temp = line.IndexOf(Chr(9), 0)
+                        index_temp = line.IndexOf(vbTab, 0)
                     Else
                         index_temp = line.IndexOf(" ", 0)
                     End If
                     i = index_temp + 1
-                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = Chr(9)
+                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = vbTab
                         i = i + 1
                     Loop
                     primer_caracter = i
                     If terminacion = True Then
-                        index21_temp = line.IndexOf(Chr(9), primer_caracter)
+                        index21_temp = line.IndexOf(vbTab, primer_caracter)
                     Else
                         index21_temp = line.IndexOf(" ", primer_caracter)
                     End If
                     cadena_temp_1 = line.Substring(0, index_temp)
                     cadena_temp_2 = line.Substring(primer_caracter, index21_temp - primer_caracter)
                     i = index21_temp + 1
-                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = Chr(9)
+                    Do While line.Substring(i, 1) = " " Or line.Substring(i, 1) = vbTab
                         i = i + 1
                     Loop
                     primer_caracter2 = i
-                    index3_temp = line.IndexOf(vbCrLf, primer_caracter)
 
                     cadena_temp_3 = line.Substring(primer_caracter2, line.Length - primer_caracter2)
                     frecuencia_temp = Val(cadena_temp_1)
@@ -526,17 +413,6 @@ Partial Public Class CURVA
                 End If
             Next
             respuesta(cual_canal).numero_de_frecuencias = lineas_del_archivo
-            ReDim switche_canal(10)
-            switche_canal(1) = CheckBox1
-            switche_canal(2) = CheckBox4
-            switche_canal(3) = CheckBox7
-            switche_canal(4) = CheckBox10
-            switche_canal(5) = CheckBox13
-            switche_canal(6) = CheckBox16
-            switche_canal(7) = CheckBox19
-            switche_canal(8) = CheckBox22
-            switche_canal(9) = CheckBox25
-            switche_canal(10) = CheckBox28
             trazo_active_checkbox(cual_canal).Checked = True
             respuesta(cual_canal).estado = True
             respuesta(cual_canal).curva_importada = True
@@ -634,7 +510,6 @@ Partial Public Class CURVA
         If controles_deshabilitados = True Then Exit Sub
         Dim A As Single
 
-        A = vision_respuesta.centro_en_db_actual()
         A = sender.value
 
         ' The chosen centre is turned into the bottom of the window; centre 80 with a range of 60
@@ -667,9 +542,6 @@ Partial Public Class CURVA
 
     End Sub
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
-        Dim proyecto_temp As String
-        proyecto_temp = proyecto.ToString
-
         ' The project text is emptied and rebuilt from the current traces before either save path
         ' uses it.
         proyecto.Clear()

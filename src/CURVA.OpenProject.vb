@@ -12,7 +12,6 @@ Partial Public Class CURVA
     End Sub
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         Using archivo_proyecto As New System.IO.StreamReader(Me.OpenFileDialog1.OpenFile())
-            Dim proyecto As String
             Me.Text = "Opening project, please wait..."
             Call abre_archivo_proyecto(archivo_proyecto, Me.OpenFileDialog1.FileName)
         End Using

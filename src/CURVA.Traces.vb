@@ -141,7 +141,7 @@ Partial Public Class CURVA
         Dim numerador, denominador, nivel, angulo_de_fase As Single
         Dim i, j As Integer
 
-        Dim x As Single = 2 ^ (1 / 48)         'para llenar la suma hacer una progresion geometrica entre estos puntos
+        'para llenar la suma hacer una progresion geometrica entre estos puntos
         For j = 1 To 480
 
             numerador = 20 * 2 ^ ((1 / 48) * j)
@@ -171,7 +171,6 @@ Partial Public Class CURVA
             numerador = 0
             nivel = 0
             denominador = 0
-            denominador = 0
         Next j
 
         respuesta(11).numero_de_frecuencias = 480
@@ -190,9 +189,6 @@ Partial Public Class CURVA
         pos.Y = e.Y
 
         Dim actual_absisa_invertida As Single = vision_respuesta.absisa_invertida(pos.X)
-        Dim actual_ordenada_invertida As Single = vision_respuesta.ordenada_invertida(pos.Y)
-
-        Dim la_pcional_ordenada_invertida As Single = vision_fase.ordenada_invertida(pos.Y)
 
         Label1.Text = "Freq: " + CStr(Math.Round(actual_absisa_invertida * 10) / 10) + " Hz."
         Label2.Text = ""
@@ -227,10 +223,9 @@ Partial Public Class CURVA
         Dim fases As Single() = New Single(numero_maximo_de_curvas) {}
 
         Dim cont As Integer
-        Dim actual_absisa As Single = frecuencia_
         For cont = 1 To numero_maximo_de_curvas
-            niveles(cont) = respuesta(cont).nivel_en(actual_absisa)
-            fases(cont) = respuesta(cont).grados_en(actual_absisa)
+            niveles(cont) = respuesta(cont).nivel_en(frecuencia_)
+            fases(cont) = respuesta(cont).grados_en(frecuencia_)
 
         Next
 

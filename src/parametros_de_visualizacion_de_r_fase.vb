@@ -43,9 +43,7 @@ Public Class parametros_de_visualizacion_de_r_fase
     Function ordenada_invertida(ByVal yy As Single)
         Dim graditos_ As Single
 
-        graditos_ = yy
-
-        graditos_ = grados_abajo + ((alto_de_canvas - (graditos_))) * ((grados_arriba - grados_abajo) / (alto_de_canvas))
+        graditos_ = grados_abajo + ((alto_de_canvas - (yy))) * ((grados_arriba - grados_abajo) / (alto_de_canvas))
 
         Return graditos_
     End Function

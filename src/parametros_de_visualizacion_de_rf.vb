@@ -26,13 +26,9 @@ Public Class parametros_de_visualizacion_de_rf
     End Sub
 
     Function centro_en_db_actual()
-        Dim safe As Single
-
-        safe = nivel_de_abajo
-
         ' ordenada_invertida(0) is the top level, nivel_de_abajo + rango_dinamico, so this is the
         ' midpoint. For example, a bottom of -60 dB with an 80 dB range gives -20 dB.
-        centro_en_db_actual = (ordenada_invertida(0) + safe) / 2
+        centro_en_db_actual = (ordenada_invertida(0) + nivel_de_abajo) / 2
 
     End Function
 
@@ -53,8 +49,7 @@ Public Class parametros_de_visualizacion_de_rf
 
     Function ordenada_invertida(ByVal yy As Single)
         Dim nivelcito_ As Single
-        nivelcito_ = yy
-        nivelcito_ = nivel_de_abajo + ((alto_de_canvas - (nivelcito_))) * (rango_dinamico / (alto_de_canvas))
+        nivelcito_ = nivel_de_abajo + ((alto_de_canvas - (yy))) * (rango_dinamico / (alto_de_canvas))
         Return nivelcito_
     End Function
 
