@@ -1,5 +1,3 @@
-Imports frequency_response.CURVA
-
 Partial Public Class CURVA
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports frequency_response.CURVA_DE_RESPUESTA
-
 
 Partial Public Class CURVA
     Inherits System.Windows.Forms.Form
