@@ -79,7 +79,7 @@ Partial Public Class CURVA
         Dim comas_iguales As Integer
         Dim terminacion As Boolean
         Dim cual_frecuencia As Integer
-        Dim lineas_del_archivo_2saltados As Integer
+        Dim lineas_de_encabezado_a_saltar As Integer
         Dim cual_linea_del_archivo As Integer
         Dim primer_caracter_2 As Integer
         'LEE LINEA DEL ARCHIVO
@@ -261,9 +261,9 @@ Partial Public Class CURVA
             linea_actual = 1
             ' TextBox59 gives the number of header lines to skip; Val of non-numeric text is 0, so
             ' nothing is skipped then.
-            lineas_del_archivo_2saltados = Val(TextBox59.Text)
+            lineas_de_encabezado_a_saltar = Val(TextBox59.Text)
             If TextBox59.Text <> "" Then
-                For i = 1 To lineas_del_archivo_2saltados
+                For i = 1 To lineas_de_encabezado_a_saltar
                     objstreamreader.ReadLine()
                 Next
             End If

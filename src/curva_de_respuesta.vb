@@ -383,24 +383,18 @@ Public Class curva_de_respuesta
 
         ElseIf orden_de_filtro = 2 Then
 
-            Dim N As Single = w
-            Dim M As Single = fc
             Dim angulo_de_fase As Single = Math.Atan(w / fc)
 
             a = 180 - orden_de_filtro * sexagesimal(angulo_de_fase)
 
         ElseIf orden_de_filtro = 3 Then
 
-            Dim N As Single = w
-            Dim M As Single = fc
             Dim angulo_de_fase As Single = Math.Atan(w / fc)
 
             a = 270 - orden_de_filtro * sexagesimal(angulo_de_fase)
 
         ElseIf orden_de_filtro = 4 Then
 
-            Dim N As Single = w
-            Dim M As Single = fc
             Dim angulo_de_fase As Single = Math.Atan(w / fc)
 
             a = 360 - orden_de_filtro * sexagesimal(angulo_de_fase)
